@@ -296,9 +296,8 @@ Public Class Form1
             Next
         Next
         For r = 0 To 17
-            ' Columns up to 100 are filled. The range input stops at 10.0 percent, which is column
-            ' 99.
-            For n = 0 To 100
+            ' Columns 0..101 are filled, as in rKeisan, since the legal-rate path reaches column 101.
+            For n = 0 To 101
                 nissu = (18 - r)
                 hoffmanKeisu1(r, n) = hoffmanKeisu(yushokuNensu, n) - hoffmanKeisu(nissu, n)
                 hIshitsuRieki1(r, n) = CDec(nenshu * hoffmanKeisu1(r, n))
