@@ -167,10 +167,11 @@ Public Class Form1
             Return True
         End If
 
-        If IsNumeric(TextYushokuNensu.Text) Then
+        ' The period is a row index of the 0..100 tables.
+        If IsNumeric(TextYushokuNensu.Text) AndAlso (CDbl(TextYushokuNensu.Text) >= 0 And CDbl(TextYushokuNensu.Text) <= 100) Then
             yushokuNensu = CInt(TextYushokuNensu.Text)
         Else
-            MsgBox("労働能力喪失期間を数字で指定してください。")
+            MsgBox("労働能力喪失期間を0から100の数字で指定してください。")
             Return True
         End If
 
@@ -696,6 +697,9 @@ Public Class Form1
         If result = DialogResult.OK Then
             pd.Print()
         End If
+        pdi.Dispose()
+        pd.Dispose()
+        printFont.Dispose()
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
